@@ -529,7 +529,7 @@ Partial Class RprIsEmri
         Me.SqlDataSource1.ConnectionParameters = MsSqlConnectionParameters1
         Me.SqlDataSource1.Name = "SqlDataSource1"
         CustomSqlQuery1.Name = "Query"
-        CustomSqlQuery1.Sql = "select * from URTEMROPR,TURTISHAR,TURTISFIS WHERE URTISHAR.URTISHAROPRID=URTEMROPR." &
+        CustomSqlQuery1.Sql = "select * from URTEMROPR,TURTISHAR,TURTISFIS WHERE TURTISHAR.URTISHAROPRID=URTEMROPR." &
             "URTOPRID AND URTISHARFISID=URTISID" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "AND URTISHARFISID=4"
         Me.SqlDataSource1.Queries.AddRange(New DevExpress.DataAccess.Sql.SqlQuery() {CustomSqlQuery1})
         Me.SqlDataSource1.ResultSchemaSerializable = resources.GetString("SqlDataSource1.ResultSchemaSerializable")
@@ -560,6 +560,8 @@ Partial Class RprIsEmri
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.TopMargin, Me.BottomMargin, Me.Detail, Me.ReportHeader, Me.GroupHeader1, Me.ReportFooter, Me.GroupFooter1})
         Me.ComponentStorage.AddRange(New System.ComponentModel.IComponent() {Me.SqlDataSource1})
+        Me.DataMember = "Query"
+        Me.DataSource = Me.SqlDataSource1
         Me.DisplayName = "İş Emri"
         Me.Font = New DevExpress.Drawing.DXFont("Arial", 9.75!)
         Me.Margins = New DevExpress.Drawing.DXMargins(32.0!, 28.0!, 37.0!, 16.0!)
