@@ -69,13 +69,18 @@ Public Class ReportPrintTests
         Assert.Equal(before, Directory.GetFiles(".").Length)
     End Sub
 
+    ''' <summary>Clicks the visible window named button, once it shows, within 60 seconds.</summary>
+    Private Shared Function Click(button As String) As Process
+        Return Process.Start("timeout", $"60 xdotool search --sync --onlyvisible --name ""^{button}$"" mousemove --window %1 5 5 click 1")
+    End Function
+
     ''' <summary>Prints through ReportPrint and returns the text of the PDF that the cups-pdf queue leaves, or Nothing.</summary>
     Private Function PrintedText(printType As ReportPrintType, Optional press As String = Nothing, Optional seconds As Integer = 60) As String
         Directory.CreateDirectory(PrintedFolder)
         Dim before = Directory.GetFiles(PrintedFolder)
-        Dim presser = Task.Run(Sub() If press IsNot Nothing Then Process.Start("timeout", $"60 xdotool search --sync --onlyvisible --name ""^{press}$"" mousemove --window %1 5 5 click 1").WaitForExit())
+        Dim presser = If(press Is Nothing, Nothing, Click(press))
         Call New ReportPrint().Print(report, printType)
-        presser.Wait()
+        presser?.WaitForExit()
         For i = 1 To seconds
             Threading.Thread.Sleep(1000)
             Dim printed = Directory.GetFiles(PrintedFolder).Except(before).FirstOrDefault()
@@ -104,9 +109,9 @@ Public Class ReportPrintTests
 
     <Fact>
     Public Sub PreviewShowsAWindowUntilItIsClosed()
-        Dim shown = Task.Run(Function() Process.Start("timeout", "60 xdotool search --sync --onlyvisible --name ""^Close$"" mousemove --window %1 5 5 click 1"))
+        Dim closer = Click("Close")
         Call New ReportPrint().Print(report, ReportPrintType.Preview)
-        shown.Result.WaitForExit()
-        Assert.Equal(0, shown.Result.ExitCode)
+        closer.WaitForExit()
+        Assert.Equal(0, closer.ExitCode)
     End Sub
 End Class
