@@ -15,7 +15,7 @@ CREATE DATABASE IF NOT EXISTS ETA_RALSANIA_2019 CHARACTER SET utf8mb4;
 CREATE USER IF NOT EXISTS 'evnotra'@'localhost' IDENTIFIED BY 'evnotra';
 GRANT ALL ON ETA_RALSANIA_2019.* TO 'evnotra'@'localhost';
 SQL
-if [ -f "$here/schema.sql" ]; then mysql --default-character-set=utf8mb4 ETA_RALSANIA_2019 < "$here/schema.sql"; fi
+mysql --default-character-set=utf8mb4 ETA_RALSANIA_2019 < "$here/schema.sql"
 pgrep -x cupsd >/dev/null || cupsd
 lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E
 lpadmin -d PDF
